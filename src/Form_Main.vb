@@ -118,7 +118,8 @@ Public Class Form_Main
 
 #Region " Donate "
     Public Sub Donate_Set()
-
+        ' Registered: the "Donate and register" button is no longer needed.
+        Button_Donate.Visible = Not PRG_Donate
     End Sub
 
 #End Region
