@@ -99,7 +99,7 @@ Public Class Web_StandIn
                 Console.WriteLine(Date.Now.ToString("HH:mm:ss") & " " & request_line & " -> " & status)
 
                 Dim head As Byte() = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Type: " & content_type & vbCrLf & _
-                                                            "Content-Length: " & body.Length & vbCrLf & extra_headers & "Connection: close" & vbCrLf & vbCrLf)
+                                                            "Content-Length: " & body.Length & vbCrLf & extra_headers & "Connection: close" & vbCrLf & "Proxy-Connection: close" & vbCrLf & vbCrLf)
                 my_stream.Write(head, 0, head.Length)
                 my_stream.Write(body, 0, body.Length)
             End Using
