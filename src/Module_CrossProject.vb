@@ -77,14 +77,13 @@ Module Module_CrossProject
     End Function
 
     ''' <summary>
-    ''' Appends a timestamped line to the log file (log_file "" is the program's log), shows it
-    ''' when show_msg, and writes it to the console too when log_console.
+    ''' Appends a timestamped line to the log file (log_file "" is the program's log) and shows it
+    ''' when show_msg. No caller asks for log_console.
     ''' </summary>
     Public Sub Update_LOG(ByVal log_text As String, ByVal show_msg As Boolean, ByVal log_file As String, ByVal log_console As Boolean)
         Try
             If log_file = "" Then log_file = Path.Combine(PRG_Path, PRG_KEY_WebName & ".log")
             File.AppendAllText(log_file, my_Get_Time(Now) & " " & log_text & vbNewLine)
-            If log_console = True Then Console.WriteLine(log_text)
         Catch ex As Exception
         End Try
 

@@ -73,7 +73,7 @@ Public Class Form_Main_Tests
     End Sub
 
     <Fact>
-    Public Sub Save_To_File_Writes_A_PNG_And_Copy_Puts_The_Image_On_The_Clipboard()
+    Public Sub Save_To_File_Writes_A_PNG()
         main_form.TextBox_URL.Text = "http://example.org"
         Click(main_form.Button_Generate)
         Dim png_file As String = Path.Combine(Path.GetTempPath, "qr_save_test.png")
@@ -87,6 +87,12 @@ Public Class Form_Main_Tests
             Assert.Equal(200, saved_image.Width)
         End Using
         File.Delete(png_file)
+    End Sub
+
+    <Fact>
+    Public Sub Copy_To_Clipboard_Puts_The_Image_There()
+        main_form.TextBox_URL.Text = "http://example.org"
+        Click(main_form.Button_Generate)
 
         Clipboard.Clear()
         Click(main_form.Button_ClipCopy)
