@@ -2,14 +2,16 @@
 
 ''' <summary>
 ''' Each test starts the web stand-in on a free port (proxy user "qr", password "secret"), points
-''' the program at it and opens the main window through My.Forms, as the program does. The
-''' settings file is removed first, and the windows are closed after the test.
+''' the program at it and opens the main window through My.Forms, as the program does (open_texts:
+''' the message boxes it shows while opening). The settings file is removed first, and the windows
+''' are closed after the test.
 ''' </summary>
 Public MustInherit Class UI_Test
     Implements IDisposable
 
     Protected ReadOnly stand_in As WebStandIn.Web_StandIn
     Protected ReadOnly main_form As Form_Main
+    Protected ReadOnly open_texts As List(Of String)
 
     Public Sub New()
         Me.New(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www"))
@@ -26,7 +28,7 @@ Public MustInherit Class UI_Test
         WEB_InitProxy("127.0.0.1:" & stand_in.Port, "qr", "secret")
 
         main_form = My_QRCODE_Generator.My.MyProject.Forms.Form_Main
-        main_form.Show()
+        open_texts = Answer_Dialogs(AddressOf main_form.Show)
         ' The update check at start would open its question during a later test.
         main_form.Timer_Update.Enabled = False
 
@@ -42,6 +44,13 @@ Public MustInherit Class UI_Test
     ''' (its text is returned), the save dialog with its own accept button.
     ''' </summary>
     Protected Function Click(ByVal my_button As Button, Optional ByVal my_answer As DialogResult = DialogResult.OK) As List(Of String)
+        Return Answer_Dialogs(AddressOf my_button.PerformClick, my_answer)
+    End Function
+
+    ''' <summary>
+    ''' Runs my_action and answers each modal dialog it opens, as Click does.
+    ''' </summary>
+    Protected Function Answer_Dialogs(ByVal my_action As Action, Optional ByVal my_answer As DialogResult = DialogResult.OK) As List(Of String)
         Dim dialog_texts As New List(Of String)
 
         Using dialog_timer As New Timer With {.Interval = 100}
@@ -58,10 +67,21 @@ Public MustInherit Class UI_Test
                                               Next
                                           End Sub
             dialog_timer.Start()
-            my_button.PerformClick()
+            my_action()
         End Using
 
         Return dialog_texts
+    End Function
+
+    ''' <summary>
+    ''' Waits up to 10 seconds for a file that another process writes; True when it is there.
+    ''' </summary>
+    Protected Shared Function Wait_For_File(ByVal file_path As String) As Boolean
+        Dim wait_until As Date = Now.AddSeconds(10)
+        Do Until File.Exists(file_path) Or Now > wait_until
+            Threading.Thread.Sleep(100)
+        Loop
+        Return File.Exists(file_path)
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -1,5 +1,6 @@
 ''' <summary>
-''' The jobs that go to the program's web site: the update check and the licence check.
+''' The jobs that go to the program's web site: the update check, the licence check and the
+''' donation page.
 ''' </summary>
 Public Class Web_Site_Tests
     Inherits UI_Test
@@ -38,11 +39,7 @@ Public Class Web_Site_Tests
 
         Assert.True(main_form.Timer_Close.Enabled)
         main_form.Timer_Close.Enabled = False
-        Dim wait_until As Date = Now.AddSeconds(10)
-        Do Until File.Exists(update_ran) Or Now > wait_until
-            Threading.Thread.Sleep(100)
-        Loop
-        Assert.True(File.Exists(update_ran))
+        Assert.True(Wait_For_File(update_ran))
     End Sub
 
     <Fact>
@@ -76,24 +73,48 @@ Public Class Web_Site_Tests
         Assert.True(main_form.Button_Donate.Visible)
     End Sub
 
+    <Fact>
+    Public Sub Donate_Hands_The_Donation_Page_To_xdg_open()
+        ' An xdg-open of the test's own, first on PATH, writes down the address it is given.
+        Dim bin_dir As String = Path.Combine(Path.GetTempPath, "qr_xdg_open_bin")
+        Dim opened_file As String = Path.Combine(bin_dir, "opened.txt")
+        Directory.CreateDirectory(bin_dir)
+        File.Delete(opened_file)
+        File.WriteAllText(Path.Combine(bin_dir, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > """ & opened_file & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x """ & Path.Combine(bin_dir, "xdg-open") & """").WaitForExit()
+
+        Dim old_path As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", bin_dir & ":" & old_path)
+        Try
+            Click(main_form.Button_Donate)
+            Assert.Empty(Click(My_QRCODE_Generator.My.MyProject.Forms.Form_Donate.Button_Donate_Web))
+            Assert.True(Wait_For_File(opened_file))
+            Assert.Equal("http://www.example.com/myqrcodegenerator/donate", File.ReadAllText(opened_file).Trim)
+        Finally
+            Environment.SetEnvironmentVariable("PATH", old_path)
+        End Try
+    End Sub
+
 End Class
 
 ''' <summary>
-''' The same update served with a wrong MD5 in the data file.
+''' The same site with wrong MD5s in the data file: for the update and for the program file.
 ''' </summary>
 Public Class Wrong_MD5_Tests
     Inherits UI_Test
 
+    Private Shared ReadOnly www_dir As String = Path.Combine(Path.GetTempPath, "qr_wrong_md5_www")
+    Private Shared ReadOnly site_dir As String = Path.Combine(www_dir, "myqrcodegenerator")
+    Private Shared ReadOnly served_dir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "myqrcodegenerator")
+
     Private Shared Function Wrong_MD5_Site() As String
-        Dim www_dir As String = Path.Combine(Path.GetTempPath, "qr_wrong_md5_www")
-        Dim site_dir As String = Path.Combine(www_dir, "myqrcodegenerator")
-        Dim served_dir As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "www", "myqrcodegenerator")
         Directory.CreateDirectory(site_dir)
         For Each served_file As String In Directory.GetFiles(served_dir)
             File.Copy(served_file, Path.Combine(site_dir, Path.GetFileName(served_file)), True)
         Next
         Dim data_file As String = Path.Combine(site_dir, "myqrcodegenerator.txt")
-        File.WriteAllText(data_file, Text.RegularExpressions.Regex.Replace(File.ReadAllText(data_file), "(upd\.md5:\|#)\w+", "${1}00000000000000000000000000000000"))
+        File.WriteAllText(data_file, Text.RegularExpressions.Regex.Replace(File.ReadAllText(data_file), "(upd\.md5:\|#)\w+", "${1}00000000000000000000000000000000") & _
+                                     PRG_KEY_MD5 & PRG_Version & ":|#00000000000000000000000000000000" & vbLf)
         Return www_dir
     End Function
 
@@ -113,6 +134,22 @@ Public Class Wrong_MD5_Tests
         Assert.Contains("wrong MD5", dialog_texts(1))
         Assert.False(main_form.Timer_Close.Enabled)
         Assert.False(File.Exists(update_file))
+    End Sub
+
+    <Fact>
+    Public Sub Opening_Warns_When_The_Program_File_Is_Not_The_Listed_MD5_And_Only_Logs_When_None_Is_Listed()
+        Assert.Contains("damaged or modified", Assert.Single(open_texts))
+
+        ' The default data file lists no MD5 for this version.
+        File.Copy(Path.Combine(served_dir, "myqrcodegenerator.txt"), Path.Combine(site_dir, "myqrcodegenerator.txt"), True)
+        Dim log_file As String = Path.Combine(PRG_Path, PRG_KEY_WebName & ".log")
+        Dim log_length As Integer = File.ReadAllText(log_file).Length
+        My_QRCODE_Generator.My.MyProject.Forms.Form_Main = Nothing
+
+        Dim new_form As Form_Main = My_QRCODE_Generator.My.MyProject.Forms.Form_Main
+        Assert.Empty(Answer_Dialogs(AddressOf new_form.Show))
+        new_form.Timer_Update.Enabled = False
+        Assert.Contains("no MD5 listed for version " & PRG_Version, File.ReadAllText(log_file).Substring(log_length))
     End Sub
 
 End Class

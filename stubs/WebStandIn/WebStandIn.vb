@@ -3,7 +3,8 @@
 ' - chart.apis.google.com/chart (Google's chart service): the QR code image, drawn with QRCoder;
 ' - www.google.com (the address of "Test proxy"): a small page;
 ' - www.example.com (the program's web site): the data file and the update file from the folder
-'   www/, the stats address (logs what it was sent) and the licence check (always refuses).
+'   www/, the stats address (logs what it was sent), the licence check (always refuses) and
+'   the donation page (takes no payment).
 ' Started with a user and a password it answers 407 to a request without those proxy
 ' credentials. Each request is logged to the console.
 '
@@ -131,6 +132,10 @@ Public Class Web_StandIn
             Case request_uri.AbsolutePath = "/myqrcodegenerator/stats"
                 Console.WriteLine("STATS " & request_uri.Query)
                 Return Encoding.UTF8.GetBytes("OK")
+
+            Case request_uri.AbsolutePath = "/myqrcodegenerator/donate"
+                content_type = "text/html"
+                Return Encoding.UTF8.GetBytes("<html><body>The web stand-in's donation page: it takes no payment.</body></html>")
 
             Case request_uri.AbsolutePath.StartsWith("/myqrcodegenerator/lic")
                 ' The licence check always refuses.
