@@ -8,11 +8,12 @@ Public Class Form_Donate
 
     Private Sub Button_Donate_Web_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Donate_Web.Click
         Try
+            Dim donate_url As String = WEB_Site_URL & PRG_KEY_WebName & "/donate"
             ' Mono opens no address handed to Process.Start alone: on Unix xdg-open hands it to the browser.
             If Environment.OSVersion.Platform = PlatformID.Unix Then
-                Process.Start("xdg-open", WEB_Site_URL & PRG_KEY_WebName & "/donate")
+                Process.Start("xdg-open", donate_url)
             Else
-                Process.Start(WEB_Site_URL & PRG_KEY_WebName & "/donate")
+                Process.Start(donate_url)
             End If
         Catch ex As Exception
             Update_LOG("ERROR [Button_Donate_Web_Click] [cannot open the donation page: " & ex.Message & "]", True, "", False)
