@@ -227,8 +227,11 @@ Public Class Form_Main
                 my_encr = ""
             End If
 
+            ' \ ; , : are special in the WiFi code and get a "\" before them.
+            Dim my_escape = Function(ByVal my_value As String) my_value.Replace("\", "\\").Replace(";", "\;").Replace(",", "\,").Replace(":", "\:")
+
             ' T is left empty when "nothing" is selected.
-            my_txt = "WIFI:T:" & my_encr & ";S:" & TextBox_WiFi_SSID.Text & ";P:" & TextBox_WiFi_Password.Text & ";;"
+            my_txt = "WIFI:T:" & my_encr & ";S:" & my_escape(TextBox_WiFi_SSID.Text) & ";P:" & my_escape(TextBox_WiFi_Password.Text) & ";;"
 
         ElseIf TabControl_QR.SelectedTab Is TabPage_Payment Then
 
@@ -239,9 +242,9 @@ Public Class Form_Main
                 GoTo generate_ready
             End If
 
-            ' verify if dot or comma
-            If TextBox_Payment_Amount.Text.Contains(",") And Not TextBox_Payment_Amount.Text.Contains(".") = True Then
-                TextBox_Payment_Amount.Text = TextBox_Payment_Amount.Text.Replace(",", ".")
+            ' verify if dot or comma: a comma after the last dot is the decimal point, and the dots before it are thousands
+            If TextBox_Payment_Amount.Text.LastIndexOf(",") > TextBox_Payment_Amount.Text.LastIndexOf(".") Then
+                TextBox_Payment_Amount.Text = TextBox_Payment_Amount.Text.Replace(".", "").Replace(",", ".")
             End If
             ' clean txt for qr info
             TextBox_Payment_Amount.Text = TextBox_Payment_Amount.Text.Replace("*", "").Replace(",", "")
@@ -341,11 +344,13 @@ generate_ready:
             Do
                 Try
                     Clipboard.SetImage(PictureBox_QR.Image)
+                    Label_Status.Text = "Image copied"
                     Exit Do
                 Catch ex As Exception
                 End Try
 
                 If my_time_out < Now Then
+                    Label_Status.Text = "ERROR: cannot copy image to clipboard"
                     my_MsgBox("ERROR: cannot copy image to clipboard, please retry", MessageBoxIcon.Error, False)
                     Exit Do
                 End If
@@ -357,7 +362,6 @@ generate_ready:
 
         End Try
 
-        Label_Status.Text = "Image copied"
         Button_ClipCopy.Enabled = True
 
     End Sub

@@ -28,6 +28,9 @@ Public Class Form_Main_Tests
         main_form.TextBox_WiFi_Password.Text = "pass word"
         main_form.RadioButton_WiFi_WEP.Checked = True
         Assert.Equal("WIFI:T:WEP;S:HomeNet;P:pass word;;", Generate_And_Decode(main_form.TabPage_WiFi))
+        main_form.TextBox_WiFi_SSID.Text = "Cafe;Bar"
+        main_form.TextBox_WiFi_Password.Text = "a:b,c\d"
+        Assert.Equal("WIFI:T:WEP;S:Cafe\;Bar;P:a\:b\,c\\d;;", Generate_And_Decode(main_form.TabPage_WiFi))
 
         main_form.TextBox_Payment_IBAN.Text = "CZ5855000000001265098001"
         main_form.TextBox_Payment_BIC.Text = "RZBCCZPP"
@@ -37,6 +40,8 @@ Public Class Form_Main_Tests
         main_form.TextBox_Payment_Date_Month.Text = "3"
         main_form.TextBox_Payment_Date_Year.Text = "2026"
         Assert.Equal("SPD*1.0*ACC:CZ5855000000001265098001+RZBCCZPP*AM:12.50*CC:CZK*DT:20260307*", Generate_And_Decode(main_form.TabPage_Payment))
+        main_form.TextBox_Payment_Amount.Text = "1.234,56"
+        Assert.Equal("SPD*1.0*ACC:CZ5855000000001265098001+RZBCCZPP*AM:1234.56*CC:CZK*DT:20260307*", Generate_And_Decode(main_form.TabPage_Payment))
     End Sub
 
     <Fact>
